@@ -661,6 +661,12 @@ Public Class Form1
 
     End Sub
 
+    Private Sub 登録完了ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 登録完了ToolStripMenuItem.Click
+
+        Button8_Click(sender, e)
+
+    End Sub
+
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         '登録サイト情報の読み込み
         Try
@@ -745,7 +751,7 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Writes strUrl entries 0 through intMaxList - 1, each encrypted on its own line, under the
+    ''' Writes strUrl entries 0 through intMaxList, each encrypted on its own line, under the
     ''' same key string used for site information.
     ''' </summary>
     Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
@@ -760,7 +766,7 @@ Public Class Form1
             If intMaxList = 0 Then Exit Sub
 
             Dim s As String
-            For Lp = 0 To intMaxList - 1
+            For Lp = 0 To intMaxList
                 s = s & getEncryptString(strUrl(Lp), "YOUR_CNF_KEY") & vbCrLf
             Next
 
@@ -1244,7 +1250,7 @@ Public Class Form1
             If intMaxList = 0 Then Exit Sub
 
             Dim s As String
-            For Lp = 0 To intMaxList - 1
+            For Lp = 0 To intMaxList
                 s = s & getEncryptString(strUrl(Lp), "YOUR_ADDON_KEY") & vbCrLf
             Next
 
