@@ -131,4 +131,119 @@ Public Class Tests
                     End Sub, Action(Of Form)))
         f.LOGビューワーToolStripMenuItem.PerformClick()
     End Sub
+
+    Public Shared Sub Job13_14_21_LicensedMenusRefuseWhileModeOff()
+        Dim f As Form1 = Start("OK", "OK", "OK", "OK", "OK", "OK")
+        f.外部URLファイルの取り込みToolStripMenuItem.PerformClick()
+        f.拡張パックのインポートToolStripMenuItem.PerformClick()
+        f.URLリストの最適化ToolStripMenuItem1.PerformClick()
+        f.LOGファイルの削除ToolStripMenuItem.PerformClick()
+        f.LOGファイルのバックアップToolStripMenuItem.PerformClick()
+        f.LOGファイルの継承ToolStripMenuItem.PerformClick()
+        Check(Messages.FindAll(Function(m) m.Contains("ライセンスが登録されていません")).Count = 6, "six refusals")
+    End Sub
+
+    Public Shared Sub Job13_ImportTextMerges()
+        Dim f As Form1 = WithList("http://a/", "http://b/")
+        MODE = True
+        Queue("OK", FilePath("in.txt", "http://b/", "http://c/", "http://c/"), "OK")
+        f.外部URLファイルの取り込みToolStripMenuItem.PerformClick()
+        Check(f.Label12.Text = "2" AndAlso Saw("取り込み件数：1") AndAlso Saw("排除された件数：2"), "one added, two excluded")
+    End Sub
+
+    Public Shared Sub Job13_ImportIntoEmptyList()
+        Dim f As Form1 = Start()
+        MODE = True
+        Queue("OK", FilePath("in.txt", "http://x/", "http://y/"), "OK")
+        f.外部URLファイルの取り込みToolStripMenuItem.PerformClick()
+        Check(f.Label12.Text = "1" AndAlso f.ComboBox1.Text = "http://x/", "zero-list path takes the whole file")
+    End Sub
+
+    Public Shared Sub Job14_15_ExtensionPackRoundTrip()
+        Dim f As Form1 = WithList("http://a/", "http://b/", "http://c/")
+        Dim p As String = FilePath("pack.add")
+        Queue(p, "OK")
+        f.外部拡張パック作成ToolStripMenuItem.PerformClick()
+        Check(String.Join(",", ReadFileAddon(p)) = "http://a/,http://b/,http://c/", "pack holds all three")
+        Dim g As Form1 = WithList("http://c/", "http://d/")
+        MODE = True
+        Queue("OK", p, "OK")
+        g.拡張パックのインポートToolStripMenuItem.PerformClick()
+        Check(g.Label12.Text = "3" AndAlso Saw("排除された件数：1"), "a, b merged, c excluded")
+    End Sub
+
+    Public Shared Sub Job16_OptimiseDropsFailures()
+        Dim l As New System.Net.HttpListener
+        l.Prefixes.Add("http://localhost:8766/")
+        l.Start()
+        Dim serve As New System.Threading.Thread(
+            Sub()
+                Try
+                    Do
+                        Dim c As System.Net.HttpListenerContext = l.GetContext()
+                        Dim path As String = c.Request.Url.AbsolutePath
+                        If path = "/missing" Then c.Response.StatusCode = 404
+                        Dim b() As Byte = System.Text.Encoding.ASCII.GetBytes(If(path = "/err", "<p>Error</p>", "<p>welcome</p>"))
+                        c.Response.OutputStream.Write(b, 0, b.Length)
+                        c.Response.Close()
+                    Loop
+                Catch ex As Exception
+                End Try
+            End Sub)
+        serve.IsBackground = True
+        serve.Start()
+        Dim f As Form1 = WithList("http://localhost:8766/ok", "http://localhost:8766/missing", "http://localhost:8766/err")
+        MODE = True
+        Queue("OK", "OK")
+        f.URLリストの最適化ToolStripMenuItem1.PerformClick()
+        l.Stop()
+        Check(f.Label12.Text = "0" AndAlso f.ComboBox1.Text = "http://localhost:8766/ok" AndAlso Saw("削除件数)：2"), "200 kept, 404 and error page dropped")
+    End Sub
+
+    Public Shared Sub Job18_VersionInfo()
+        Dim f As Form1 = Start()
+        f.バージョン情報ToolStripMenuItem.PerformClick()
+        Check(f.Visible, "splash closed by itself")
+    End Sub
+
+    Public Shared Sub Job19_LicenceRefused()
+        Dim stub As Process = Process.Start("mono", Path.GetFullPath("stubs/LicenseServer/bin/Debug/net48/LicenseServer.exe"))
+        Try
+            Threading.Thread.Sleep(2000)
+            Dim f As Form1 = Start("OK", "OK")
+            f.ライセンス認証ToolStripMenuItem.PerformClick()
+            Dim f2 As Form2 = CType(f.OwnedForms.First(Function(o) TypeOf o Is Form2), Form2)
+            f2.Button1.PerformClick()
+            f2.TextBox1.Text = "ANY-KEY"
+            f2.Button1.PerformClick()
+            Check(Saw("ライセンスキーを入力") AndAlso Saw("ライセンスを確認できませんでした"), "empty key asked for, key refused")
+            Check(Not MODE AndAlso LoadModeFile()(0) = "False", "MODE stays off")
+        Finally
+            stub.Kill()
+        End Try
+    End Sub
+
+    Public Shared Sub Job21_LogDeleteBackupInherit()
+        Dim f As Form1 = WithList("http://a/", "http://b/")
+        f.Button8.PerformClick()
+        MODE = True
+        Dim b As String = FilePath("backup.LOG")
+        Queue(b, "OK")
+        f.LOGファイルのバックアップToolStripMenuItem.PerformClick()
+        Queue("OK", "OK")
+        f.LOGファイルの削除ToolStripMenuItem.PerformClick()
+        Check(strLogUrl Is Nothing AndAlso Not File.Exists(FilePath("SEOINSERT.LOG")) AndAlso f.Label15.Text = "0", "deleted")
+        Queue("OK", b, "OK")
+        f.LOGファイルの継承ToolStripMenuItem.PerformClick()
+        Check(strLogUrl.Length = 1 AndAlso strLogUrl(0).StartsWith("http://a/|"), "backup inherited")
+    End Sub
+
+    Public Shared Sub Job22_CloseConfirmation()
+        Dim f As Form1 = Start("Cancel")
+        f.Close()
+        Check(Not f.IsDisposed AndAlso f.Visible, "Cancel keeps the window")
+        Queue("OK")
+        f.Close()
+        Check(Saw("終了します") AndAlso Not f.Visible, "OK closes")
+    End Sub
 End Class
