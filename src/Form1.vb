@@ -1036,8 +1036,10 @@ Public Class Form1
                     End If
                 End Try
             Catch ex As Exception
+                ' The list is left as it was, since the URLs after this one were never checked.
                 MsgBox("URL最適化に失敗しました。", MsgBoxStyle.Critical)
-                Exit For
+                f3.Dispose()
+                Exit Sub
             End Try
 
             ' Repaints the window between requests, since the loop keeps the message loop busy.

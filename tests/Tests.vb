@@ -173,6 +173,12 @@ Public Class Tests
     End Sub
 
     Public Shared Sub Job16_OptimiseDropsFailures()
+        Dim g As Form1 = WithList("", "http://localhost:8766/ok")
+        MODE = True
+        Queue("OK", "OK", "OK")
+        g.URLリストの最適化ToolStripMenuItem1.PerformClick()
+        Check(g.Label12.Text = "1" AndAlso Saw("最適化に失敗") AndAlso Not Saw("最適化が完了"), "a blank entry stops it, the list kept")
+        Answers.Clear()
         Dim l As New System.Net.HttpListener
         l.Prefixes.Add("http://localhost:8766/")
         l.Start()
