@@ -456,17 +456,22 @@ Public Class Form1
         Dim i As Integer
         Dim c As Integer = 0
         Dim strUrls As String()
-        ' Copies every entry except the current index into strUrls, shifting later entries down
-        ' one place.
+        ' Copies every entry except the current one and its copies into strUrls, shifting later
+        ' entries down.
         For i = 0 To intMaxList
             If Not i = intPosList Then '同じURLでなかったら詰める
-                ReDim Preserve strUrls(c)
                 If Not strUrl(i) = strUrl(intPosList) Then
+                    ReDim Preserve strUrls(c)
                     strUrls(c) = strUrl(i)
+                    c = c + 1
                 End If
-                c = c + 1
             End If
         Next
+
+        ' When nothing is left, the list becomes one empty slot, as after an optimisation.
+        If strUrls Is Nothing Then
+            ReDim strUrls(0)
+        End If
 
         '初期化し詰める
         strUrl = Nothing
@@ -476,9 +481,9 @@ Public Class Form1
 
         MsgBox("URLを削除しました", MsgBoxStyle.Information)
         ' Keeps the position valid after removal. Example: [a,b,c] at position 1 becomes [a,c] and
-        ' loads c; at position 2 it becomes [a,b], 1 is less than 2, so the position moves to 1
-        ' and loads b.
-        If intMaxList < intPosList Then intPosList = intPosList - 1
+        ' loads c; at position 2 it becomes [a,b], 1 is less than 2, so the position moves to the
+        ' last index, 1, and loads b.
+        If intMaxList < intPosList Then intPosList = intMaxList
         ViewRepaint()
         Web_read(strUrl(intPosList))
 

@@ -98,6 +98,9 @@ Public Class Tests
         Queue("Yes", "OK")
         f.Button6.PerformClick()
         Check(f.ComboBox1.Text = "http://b/" AndAlso f.Label12.Text = "0" AndAlso f.Label14.Text = "0", "last deleted")
+        Queue("Yes", "OK")
+        f.Button6.PerformClick()
+        Check(f.ComboBox1.Text = "" AndAlso f.Label12.Text = "0", "only entry deleted")
     End Sub
 
     Public Shared Sub Job10_11_RefuseHomePage()
