@@ -336,15 +336,16 @@ Public Class Form1
         Try
             ' Tries names in array order and stops at the first whose first match is a text,
             ' password or textarea input. Example: a page with a hidden "name" and a text "user"
-            ' skips "name", "Name", "NAME" and stops at "user". Lookup errors are swallowed by the
-            ' Try.
-            For i = 0 To str.Length
+            ' skips "name", "Name", "NAME" and stops at "user". When no name qualifies, Nothing is
+            ' returned and nothing is filled. Lookup errors are swallowed by the Try.
+            For i = 0 To str.Length - 1
                 el = doc.GetElementsByName(str(i).ToString)
                 '抽出要素が０以外、属性の確認
                 If el.Count <> 0 AndAlso (el(0).GetAttribute("type") = "text" Or el(0).GetAttribute("type") = "password" Or el(0).GetAttribute("type") = "textarea") Then
                     Exit For
                 End If
             Next
+            If i = str.Length Then el = Nothing
 
         Catch ex
         End Try
@@ -354,6 +355,7 @@ Public Class Form1
     '値の設定
     Private Sub setInputValue(ByVal val As String, ByVal inp As HtmlElementCollection)
         Dim i As Integer
+        If inp Is Nothing Then Exit Sub
         For i = 0 To inp.Count - 1
             ' Every element with the chosen name receives the value, not only the first one.
             inp(i).InnerText = val
