@@ -88,7 +88,7 @@ Public Class Form1
             ' A missing or unreadable log is tolerated: strLogUrl stays as it was and intLogList
             ' stays 0, so no URL is skipped as logged.
             strLogUrl = LoadLogFile()
-            intLogList = strLogUrl.Length - 1
+            intLogList = strLogUrl.Length
         Catch ex As Exception
 
         End Try
@@ -1413,7 +1413,7 @@ Public Class Form1
                 ' A failure to reload here is swallowed, so the completion message still appears
                 ' and the previous strLogUrl and count stay.
                 strLogUrl = LoadLogFile()
-                intLogList = strLogUrl.Length - 1
+                intLogList = strLogUrl.Length
             Catch ex As Exception
             End Try
 
