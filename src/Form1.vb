@@ -102,6 +102,7 @@ Public Class Form1
         Catch ex As Exception
             MsgBox("致命的なエラーが発生しました。再インストールしてください。", MsgBoxStyle.Critical)
             Me.Close()
+            Exit Sub
         End Try
 
         ''読み込み中表示を開く

@@ -32,11 +32,8 @@ Public Class Tests
     Public Shared Sub Job01_UnreadableModeFileIsFatal()
         WriteFile("not encrypted" & vbCrLf, ModePath())
         Queue("OK")
-        Try
-            Dim f As New Form1
-        Catch ex As ObjectDisposedException
-        End Try
-        Check(Saw("致命的なエラー"), "fatal message")
+        Dim f As New Form1
+        Check(Saw("致命的なエラー") AndAlso f.IsDisposed, "fatal message, then closed")
     End Sub
 
     Public Shared Sub Job03_04_NextAndPrevious()

@@ -4,5 +4,12 @@ Namespace My
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.SEOINSERT.Form1
         End Sub
+
+        ' A Form1 that closed itself while starting (an unreadable mode file) is not run.
+        Protected Overrides Sub OnRun()
+            OnCreateMainForm()
+            If Me.MainForm.IsDisposed Then Exit Sub
+            MyBase.OnRun()
+        End Sub
     End Class
 End Namespace
