@@ -56,7 +56,7 @@ Public Class Form1
     Dim setPass2 As String()
     Dim setTitle As String()
     Dim setMessage As String()
-    Dim setBunner As String()
+    Dim setBanner As String()
     Dim setKeyword As String()
     Dim setCategory As String()
     Dim setAdminMessage As String()
@@ -163,7 +163,7 @@ Public Class Form1
         setPass2 = {"pass2", "Pass2", "PASS2", "password2", "Password2", "PASSWORD2", "del2", "pw2", "Fpass2", "pwd2"}
         setTitle = {"title", "Title", "TITLE", "sub", "Ftitle", "site", "sitename", "siteurl"}
         setMessage = {"message", "Message", "MESSAGE", "comment", "COMMENT", "Comment", "Fsyoukai", "msg", "sitecomment"}
-        setBunner = {"banner", "Banner", "BANNER", "Fbana_url", "b_url", "sitebanner"}
+        setBanner = {"banner", "Banner", "BANNER", "Fbana_url", "b_url", "sitebanner"}
         setKeyword = {"Fkey", "key", "keyword", "sitekeyword"}
         setCategory = {"Fadd_kt"}
         setAdminMessage = {"Fto_admin"}
@@ -178,7 +178,7 @@ Public Class Form1
         ' and f6.Visible.
         f6 = New Form6
         'スプラッシュの表示
-        ShowSprash()
+        ShowSplash()
 
         'デザイナによって作成されたコード
         InitializeComponent()
@@ -192,7 +192,7 @@ Public Class Form1
     ''' ShowDialog blocks, so the constructor does not continue to InitializeComponent until Form5
     ''' is closed.
     ''' </summary>
-    Private Sub ShowSprash()
+    Private Sub ShowSplash()
         Dim f5 As New Form5()
         f5.ShowDialog()
         f5.Dispose()
@@ -380,7 +380,7 @@ Public Class Form1
         setInputValue(TextBox5.Text, col)
         col = getInput(setTitle)
         setInputValue(TextBox6.Text, col)
-        col = getInput(setBunner)
+        col = getInput(setBanner)
         setInputValue(TextBox7.Text, col)
         col = getInput(setKeyword)
         setInputValue(TextBox8.Text, col)
@@ -1151,7 +1151,7 @@ Public Class Form1
     End Sub
 
     Private Sub バージョン情報ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem.Click
-        ShowSprash()
+        ShowSplash()
     End Sub
 
     ''拡張パックのインポート
