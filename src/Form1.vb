@@ -224,10 +224,6 @@ Public Class Form1
             Return
         End If
 
-        Dim oldPosList As Integer
-        oldPosList = intPosList
-
-
         ''登録済みの対象外を行う場合
         If CheckBox1.Checked Then
             ' With skipping on, chkPosList returns the next index not found in the log, or the
@@ -286,16 +282,11 @@ Public Class Form1
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
 
-            ' The integer is compared with the string "0" through VB conversion; at the first
-            ' entry nothing happens. Any exception later in the handler, such as an empty strUrl,
-            ' is swallowed.
-            If intPosList = "0" Then
+            ' At the first entry nothing happens. Any exception later in the handler, such as an
+            ' empty strUrl, is swallowed.
+            If intPosList = 0 Then
                 Exit Sub
             End If
-
-
-            Dim oldPosList As Integer
-            oldPosList = intPosList
 
             If CheckBox1.Checked Then
                 intPosList = chkPosList(intPosList, False) '対象外なら飛ばすと同時に設定
@@ -340,7 +331,7 @@ Public Class Form1
             ' skips "name", "Name", "NAME" and stops at "user". When no name qualifies, Nothing is
             ' returned and nothing is filled. Lookup errors are swallowed by the Try.
             For i = 0 To str.Length - 1
-                el = doc.GetElementsByName(str(i).ToString)
+                el = doc.GetElementsByName(str(i))
                 '抽出要素が０以外、属性の確認
                 If el.Count <> 0 AndAlso (el(0).GetAttribute("type") = "text" Or el(0).GetAttribute("type") = "password" Or el(0).GetAttribute("type") = "textarea") Then
                     Exit For
@@ -417,7 +408,7 @@ Public Class Form1
         Dim ex As Exception
         Try
             For i = 0 To str.Length
-                el = doc.GetElementsByName(str(i).ToString)
+                el = doc.GetElementsByName(str(i))
                 '抽出要素が０以外、属性の確認
                 If el.Count <> 0 Then
                     '値の設定
@@ -830,7 +821,6 @@ Public Class Form1
             End If
 
 
-            Dim s As String = ""
             Dim openFileDialog1 As OpenFileDialog = New OpenFileDialog()
             openFileDialog1.FileName = ""
             openFileDialog1.InitialDirectory = stCurrentDir
@@ -941,20 +931,6 @@ Public Class Form1
         f3.ProgressBar1.Style = ProgressBarStyle.Continuous '//動的に更新されるプログレスバー
 
         f3.Refresh()
-
-        Try
-
-
-        Catch ex As Exception
-
-        End Try
-
-
-        Dim msg1 As String = "新規登録は停止されています" '、登録締め切り
-        Dim msg2 As String = "This domain has been blocked"
-        Dim msg3 As String = "HPTOUROKUSERVICE.com"
-        Dim msg4 As String = "Forbidden"
-
 
         Dim i As Integer
         Dim m As String
@@ -1176,7 +1152,6 @@ Public Class Form1
             End If
 
 
-            Dim s As String = ""
             Dim openFileDialog1 As OpenFileDialog = New OpenFileDialog()
             openFileDialog1.FileName = ""
             openFileDialog1.InitialDirectory = stCurrentDir
